@@ -124,13 +124,14 @@ Public Class Form1
 
     Public Sub countdownTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles countdownTimer.Tick
         timeLeft = timeLeft.Subtract(TimeSpan.FromSeconds(1))
+        If timeLeft.TotalSeconds < 0 AndAlso Not CheckBoxRestart.Checked Then timeLeft = TimeSpan.Zero
         If totalTime.TotalSeconds > 0 Then
             progress = (totalTime.TotalSeconds - timeLeft.TotalSeconds) / totalTime.TotalSeconds
         End If
 
 
-        ' On this tick the countdown has just reached zero, or has passed it when it was started
-        ' with nothing left.
+        ' On this tick the countdown has just reached zero, or, with Restart checked, has passed it
+        ' when it was started with nothing left.
         If timeLeft.TotalSeconds <= 0 Then
             LabelTime.Text = "00:00:00"
 

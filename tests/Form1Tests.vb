@@ -163,6 +163,25 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub CompletionWithoutRestartStandsAtZero()
+        form.ButtonStart.PerformClick()
+        Tick(form, 1)
+        Assert.Equal("00:00:00", form.LabelTime.Text)
+        For i = 1 To 5
+            form.ButtonIncreaseSeconds.PerformClick()
+        Next
+        Assert.Equal("00:00:05", form.LabelTime.Text)
+        Assert.Equal("0%", form.LabelPercent.Text)
+
+        form.ButtonStart.PerformClick()
+        Tick(form, 5)
+        form.ButtonStart.PerformClick()
+        Tick(form, 1)
+        Assert.Equal("00:00:00", form.LabelTime.Text)
+        Assert.Equal("100%", form.LabelPercent.Text)
+    End Sub
+
+    <Fact>
     Public Sub Rules()
         ' Rounds to even.
         Assert.Equal("12%", form.DecimalToPercent(0.125D))
