@@ -55,7 +55,7 @@ Public Class Form1
         ' negative time.
         If timeLeft.TotalSeconds < 0 Then timeLeft = TimeSpan.Zero
 
-        LabelTime.Text = timeLeft.ToString("hh\:mm\:ss")
+        LabelTime.Text = Math.Floor(timeLeft.TotalHours).ToString("00") & timeLeft.ToString("\:mm\:ss")
 
         ' While running, only timeLeft moves and the duration stays fixed. Adjusting therefore
         ' changes the current run without changing what Restart goes back to.
@@ -77,7 +77,7 @@ Public Class Form1
         timeLeft = timeLeft.Add(TimeSpan.FromMinutes(amount))
         If timeLeft.TotalSeconds < 0 Then timeLeft = TimeSpan.Zero
 
-        LabelTime.Text = timeLeft.ToString("hh\:mm\:ss")
+        LabelTime.Text = Math.Floor(timeLeft.TotalHours).ToString("00") & timeLeft.ToString("\:mm\:ss")
 
         If Not countdownTimer.Enabled Then
             totalTime = totalTime.Add(TimeSpan.FromMinutes(amount))
@@ -94,7 +94,7 @@ Public Class Form1
         timeLeft = timeLeft.Add(TimeSpan.FromSeconds(amount))
         If timeLeft.TotalSeconds < 0 Then timeLeft = TimeSpan.Zero
 
-        LabelTime.Text = timeLeft.ToString("hh\:mm\:ss")
+        LabelTime.Text = Math.Floor(timeLeft.TotalHours).ToString("00") & timeLeft.ToString("\:mm\:ss")
 
         If Not countdownTimer.Enabled Then
             totalTime = totalTime.Add(TimeSpan.FromSeconds(amount))
@@ -108,7 +108,7 @@ Public Class Form1
     End Sub
 
     Public Sub StartCountdown()
-        LabelTime.Text = timeLeft.ToString("hh\:mm\:ss")
+        LabelTime.Text = Math.Floor(timeLeft.TotalHours).ToString("00") & timeLeft.ToString("\:mm\:ss")
         LabelPercent.Text = DecimalToPercent(progress)
 
         LabelTime.ForeColor = SystemColors.ControlText
@@ -154,7 +154,7 @@ Public Class Form1
                     If (CheckBoxLog.Checked) Then
                         ' Each entry reads like "3 Completed 00:05:00": the run count, then the
                         ' full duration.
-                        ListBoxLog.Items.Add(dones & " Completed " & totalTime.ToString("hh\:mm\:ss"))
+                        ListBoxLog.Items.Add(dones & " Completed " & Math.Floor(totalTime.TotalHours).ToString("00") & totalTime.ToString("\:mm\:ss"))
                         SaveLog()
                     End If
                 End If
@@ -177,7 +177,7 @@ Public Class Form1
             End If
         End If
 
-        LabelTime.Text = timeLeft.ToString("hh\:mm\:ss")
+        LabelTime.Text = Math.Floor(timeLeft.TotalHours).ToString("00") & timeLeft.ToString("\:mm\:ss")
         LabelPercent.Text = DecimalToPercent(progress)
     End Sub
 
@@ -252,7 +252,7 @@ Public Class Form1
 
     Public Sub ButtonRestart_Click(sender As Object, e As EventArgs) Handles ButtonRestart.Click
         timeLeft = totalTime
-        LabelTime.Text = timeLeft.ToString("hh\:mm\:ss")
+        LabelTime.Text = Math.Floor(timeLeft.TotalHours).ToString("00") & timeLeft.ToString("\:mm\:ss")
 
         blinkTimer.Stop()
         LabelTime.ForeColor = SystemColors.ControlText

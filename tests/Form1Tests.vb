@@ -63,6 +63,13 @@ Public Class Form1Tests
         Assert.Equal("00:01:01", form.LabelTime.Text)
         form.ButtonRestart.PerformClick()
         Assert.Equal("00:01:00", form.LabelTime.Text)
+
+        ' Whole days show as hours.
+        form.ButtonReset.PerformClick()
+        For i = 1 To 25
+            form.ButtonIncreaseHours.PerformClick()
+        Next
+        Assert.Equal("25:00:00", form.LabelTime.Text)
     End Sub
 
     <Fact>
