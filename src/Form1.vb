@@ -192,11 +192,10 @@ Public Class Form1
     End Sub
 
     Public Function DecimalToPercent(v As Decimal) As String
-        Dim d As Decimal = Decimal.Multiply(v, 100)
+        Dim d As Decimal = v * 100
         ' Decimal rounding is to even. For example, 0.125 gives 12.5, which shows as "12%", while
         ' 0.135 gives 13.5, which shows as "14%".
-        Dim result As String = Math.Round(Decimal.Multiply(v, 100)).ToString() & "%"
-        Return result
+        Return Math.Round(d).ToString() & "%"
     End Function
 
     ''' <summary>
