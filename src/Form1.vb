@@ -204,11 +204,11 @@ Public Class Form1
     ''' </summary>
     Public Sub NewTimer(t As String, v As Decimal)
         If t = "sec" Then
-            totalTime = TimeSpan.FromSeconds(Convert.ToDouble(v))
+            totalTime = TimeSpan.FromSeconds(v)
         ElseIf t = "min" Then
-            totalTime = TimeSpan.FromMinutes(Convert.ToDouble(v))
+            totalTime = TimeSpan.FromMinutes(v)
         ElseIf t = "hr" Then
-            totalTime = TimeSpan.FromHours(Convert.ToDouble(v))
+            totalTime = TimeSpan.FromHours(v)
         End If
 
         timeLeft = totalTime
